@@ -285,7 +285,7 @@ Partial Class Form1
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = "圖片檔|*.png|*.jpg|*.jpeg"
+        Me.OpenFileDialog1.Filter = "圖片檔|*.png;*.jpg;*.jpeg"
         '
         'SaveFileDialog1
         '

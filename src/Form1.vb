@@ -54,7 +54,7 @@ Public Class Form1
         bp = New Bitmap(PictureBox1.Image)
         ' MouseDown fires for each click of the double-click too, so those points are also in the
         ' arrays by now.
-        For j As Integer = 0 To i
+        For j As Integer = 0 To i - 1
             Dim c As Color = bp.GetPixel(x(j), y(j))
             ' Hex parts are not zero-padded: R=5, G=255, B=0 gives "5ff0".
             z += Convert.ToString(c.R, 16) + Convert.ToString(c.G, 16) + Convert.ToString(c.B, 16)
