@@ -39,11 +39,13 @@ Public Class Form1Tests
     ' 200x120: top left (255,0,0), top right (5,255,0), bottom left (0,0,255), bottom right (18,52,86).
     Private Function OpenQuarters() As String
         Dim file As String = Path.Combine(dir, "q.png")
-        Using bp As New Bitmap(200, 120), g As Graphics = Graphics.FromImage(bp)
-            g.FillRectangle(New SolidBrush(Color.FromArgb(255, 0, 0)), 0, 0, 100, 60)
-            g.FillRectangle(New SolidBrush(Color.FromArgb(5, 255, 0)), 100, 0, 100, 60)
-            g.FillRectangle(New SolidBrush(Color.FromArgb(0, 0, 255)), 0, 60, 100, 60)
-            g.FillRectangle(New SolidBrush(Color.FromArgb(18, 52, 86)), 100, 60, 100, 60)
+        Using bp As New Bitmap(200, 120)
+            For px As Integer = 0 To 199
+                For py As Integer = 0 To 119
+                    bp.SetPixel(px, py, If(py < 60, If(px < 100, Color.FromArgb(255, 0, 0), Color.FromArgb(5, 255, 0)),
+                                                    If(px < 100, Color.FromArgb(0, 0, 255), Color.FromArgb(18, 52, 86))))
+                Next
+            Next
             bp.Save(file)
         End Using
         Friendly("OpenFileDialog1").FileName = file
