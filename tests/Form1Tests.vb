@@ -23,8 +23,9 @@ Public Class Form1Tests
     End Function
 
     ' Runs a call that opens a modal window, and presses its Accept (or Cancel) button until it is gone.
+    ' Mono's file dialog was seen to hang when pressed in its first moments, hence the slow tick.
     Private Sub Answering(action As Action, Optional cancel As Boolean = False)
-        Dim t As New Timer With {.Interval = 100}
+        Dim t As New Timer With {.Interval = 1000}
         AddHandler t.Tick, Sub()
                                For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If m.Modal Then CType(If(cancel, m.CancelButton, m.AcceptButton), IButtonControl).PerformClick()
