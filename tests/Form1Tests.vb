@@ -38,7 +38,7 @@ Public Class Form1Tests
     End Sub
 
     ' 200x120: top left (255,0,0), top right (5,255,0), bottom left (0,0,255), bottom right (18,52,86).
-    Private Function OpenQuarters() As String
+    Private Sub OpenQuarters()
         Dim file As String = Path.Combine(dir, "q.png")
         Using bp As New Bitmap(200, 120)
             For px As Integer = 0 To 199
@@ -51,8 +51,7 @@ Public Class Form1Tests
         End Using
         Friendly("OpenFileDialog1").FileName = file
         Answering(Sub() Friendly("開啟OToolStripMenuItem").PerformClick())
-        Return file
-    End Function
+    End Sub
 
     Private Sub Mouse(name As String, x As Integer, y As Integer)
         GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).
@@ -136,7 +135,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CancelledOpenOrSaveChangesNothing()
-        Dim file As String = OpenQuarters()
+        OpenQuarters()
         Dim box As PictureBox = Friendly("PictureBox1")
         Dim shown As Image = box.Image
         Answering(Sub() Friendly("開啟OToolStripMenuItem").PerformClick(), cancel:=True)
