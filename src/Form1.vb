@@ -40,6 +40,10 @@ Public Class Form1
             y = New Short(1000) {}
 
         End If
+        If i > x.GetUpperBound(0) Then
+            ReDim Preserve x(i + 1000)
+            ReDim Preserve y(i + 1000)
+        End If
         ' PictureBox1 uses AutoSize, so click coordinates match image pixels one to one.
         x(i) = e.X
         y(i) = e.Y
@@ -51,14 +55,21 @@ Public Class Form1
     Private Sub Form1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
         z = ""
         Dim bp As Bitmap
+        If PictureBox1.Image Is Nothing Then
+            i = 0
+            Exit Sub
+        End If
         bp = New Bitmap(PictureBox1.Image)
         ' MouseDown fires for each click of the double-click too, so those points are also in the
         ' arrays by now.
         For j As Integer = 0 To i - 1
+            ' PictureBox1 fills the window, so a point may lie beside the picture: it has no colour.
+            If x(j) >= bp.Width OrElse y(j) >= bp.Height Then Continue For
             Dim c As Color = bp.GetPixel(x(j), y(j))
             ' Hex parts are not zero-padded: R=5, G=255, B=0 gives "5ff0".
             z += Convert.ToString(c.R, 16) + Convert.ToString(c.G, 16) + Convert.ToString(c.B, 16)
         Next
+        bp.Dispose()
         MsgBox(z)
         ' The next MouseDown sees i = 0 and starts new arrays.
         i = 0

@@ -103,10 +103,13 @@ Public Class Form1Tests
     End Sub
 
     ' Parts are not zero-padded: (5,255,0) gives "5ff0", (0,0,255) gives "00ff".
+    ' A double-click before any picture reads nothing and drops its points; a point beside the picture has no colour.
     <Fact>
     Public Sub DoubleClickReadsTheColourOfEveryRecordedPoint()
+        DoubleClick(50, 30)
         OpenQuarters()
         Mouse("OnMouseDown", 150, 30)
+        Mouse("OnMouseDown", 300, 200)
         Mouse("OnMouseDown", 50, 90)
         DoubleClick(150, 90)
         Assert.Equal("5ff000ff123456123456", Colours())
