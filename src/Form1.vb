@@ -32,7 +32,7 @@ Public Class Form1
     Dim y As Short() = New Short(1000) {}
     Dim i As Short = 0
     Dim z As String = ""
-    Private Sub Form1_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         '座標
 
         If i = 0 Then
@@ -52,7 +52,7 @@ Public Class Form1
         ToolStripStatusLabel3.Text = "Y:" & y(i)
         i += 1
     End Sub
-    Private Sub Form1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
+    Private Sub PictureBox1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
         z = ""
         Dim bp As Bitmap
         If PictureBox1.Image Is Nothing Then
