@@ -20,7 +20,7 @@ Public Class Form1
     Private Sub 儲存SToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 儲存SToolStripMenuItem.Click
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim textWriter As TextWriter = File.CreateText(SaveFileDialog1.FileName)
-            textWriter.WriteLine(z)
+            textWriter.WriteLine(colors)
             textWriter.Close()
         End If
         '存檔
@@ -31,7 +31,7 @@ Public Class Form1
     Dim x As Short() = New Short(1000) {}
     Dim y As Short() = New Short(1000) {}
     Dim i As Short = 0
-    Dim z As String = ""
+    Dim colors As String = ""
     Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         '座標
 
@@ -53,7 +53,7 @@ Public Class Form1
         i += 1
     End Sub
     Private Sub PictureBox1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
-        z = ""
+        colors = ""
         Dim bp As Bitmap
         If PictureBox1.Image Is Nothing Then
             i = 0
@@ -67,10 +67,10 @@ Public Class Form1
             If x(j) >= bp.Width OrElse y(j) >= bp.Height Then Continue For
             Dim c As Color = bp.GetPixel(x(j), y(j))
             ' Hex parts are not zero-padded: R=5, G=255, B=0 gives "5ff0".
-            z += Convert.ToString(c.R, 16) + Convert.ToString(c.G, 16) + Convert.ToString(c.B, 16)
+            colors += Convert.ToString(c.R, 16) + Convert.ToString(c.G, 16) + Convert.ToString(c.B, 16)
         Next
         bp.Dispose()
-        MsgBox(z)
+        MsgBox(colors)
         ' The next MouseDown sees i = 0 and starts new arrays.
         i = 0
         '顏色登入&判斷

@@ -66,7 +66,7 @@ Public Class Form1Tests
     End Sub
 
     Private Function Colours() As String
-        Return GetType(Form1).GetField("z", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Return GetType(Form1).GetField("colors", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
     Private Function Status() As String
